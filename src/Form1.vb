@@ -21,7 +21,7 @@ Public Class Form1
     Private Sub hb0_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hb0.ValueChanged
         Calculate()
     End Sub
-    Private Sub age_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bmi.ValueChanged
+    Private Sub bmi_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bmi.ValueChanged
         Calculate()
     End Sub
     Private Sub blood_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles blood.ValueChanged
